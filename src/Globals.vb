@@ -99,6 +99,7 @@ Module Globals
         glbSpeedMin = 0
         glbSpeedMax = 20
         glbSpeedCurrent = 10
+        SetVideoSpeed()
         FillStartTimes() 'This procedure causes alphabet and numberOfLetters to be filled, which is important
 
     End Sub

@@ -72,7 +72,7 @@ startagain:
         'Attempts to open the given multimedia file.
         mciString = "open """ & filename & """ Type mpegVideo Alias animation parent " & strName
         Dim long1 As Long = 0
-        retVal = mciSendString(mciString, vbNullString, long1, IntPtr.Zero)
+        retVal = mciSendString(mciString, 0, long1, IntPtr.Zero)
 
         If retVal Then
             ShowError("1", mciString, retVal)
@@ -174,7 +174,7 @@ LoadAVideoErrorHandler:
         lRet = mciSendString("seek animation to " & start, 0, 0, 0)
         ' Plays a single frame with wait so that the frame just sought is actually drawn.
         lRet = mciSendString("play animation from " & start & " to " & start + 1 & " wait", 0, 0, 0)
-        Dim rndLettersPerSecond As Integer
+        Dim rndLettersPerSecond As Double
 
         rndLettersPerSecond = (CShort(glbLettersPerSecond * 100) / 100)
 
@@ -189,6 +189,7 @@ LoadAVideoErrorHandler:
 
         Dim lRet, PadFiveSubscript, startPos, stopPos, padFivesPerLetter As Integer
         Dim i, wordLength, leftIndex, rightIndex, indexi As Short
+        glbSpeedOfLastWord = glbLettersPerSecond
 
         wordLength = Len(theWord)
 

@@ -73,10 +73,12 @@ Friend Class formAdvanced
         ' Initialization code for formPractice
         ' ---------------
         If glbNoSetup = False Then
-            ' SetupForm runs once per visit while glbNoSetup is False. Setting it True keeps the
-            ' current word and score when the form is reactivated after the results page or the
-            ' alphabet chart, which set it True before leaving.
+            ' SetupForm and SetupNewQuiz run once per visit while glbNoSetup is False, so a visit
+            ' starts from zero. Setting it True keeps the current word and score when the form is
+            ' reactivated after the results page or the alphabet chart, which set it True before
+            ' leaving.
             SetupForm()
+            SetupNewQuiz()
             txtEnter.Text = ""
             glbNoSetup = True
         End If
@@ -308,6 +310,7 @@ Friend Class formAdvanced
     Public Sub SetupNewQuiz()
 
         glbCounter = 0
+        glbnumWordsCounter = 0
         glbNumLettersSeen = 0
         glbTotalTimeElapsed = 0.0
         RemoveItemsFromLists()
@@ -729,8 +732,9 @@ Friend Class formAdvanced
             ' ------------
             Select Case glbLevel
                 Case 1
-                    ' Mid is 1-based, so index 0 picks the first letter of glbSubsetOfLetters.
-                    word = Mid(glbSubsetOfLetters, randIndex + 1, 1)
+                    ' Mid is 1-based, so index 0 picks the first letter of glbSubsetOfLetters. The tape
+                    ' holds lower-case letters only.
+                    word = LCase(Mid(glbSubsetOfLetters, randIndex + 1, 1))
                 Case 2
                     word = glbMyFirstFingerSpellerList(randIndex)
                 Case 3, 4
@@ -807,6 +811,7 @@ Friend Class formAdvanced
             lengthOfWord = Len(word)
             ' GetRandomWord never returns an empty word, so Asc always has a character here.
             lastLetterWord = Asc(Mid(word, lengthOfWord, 1))                  ' ASCII value of the letter on the far right of the word
+            firstLetterWord = Asc(Mid(word, 1, 1))
 
             ' Now a call to Dictionary().exists(word) to decide if it is a duplicate word
             ' If not a duplicate, then call to find out if it is within 1 of the length of the key

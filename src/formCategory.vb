@@ -176,6 +176,11 @@ Friend Class formCategory
         ' Tag holds "0" to "2", matching the button's index in cmdCategory and currentCategories.
         i = CShort(CType(eventSender, Button).Tag)
         glbselectedCategory = currentCategories(i)
+        ' In a quiz the chosen number of words is taken as Go takes it.
+        If glbState = 2 Then
+            Call cmdGo_Click(cmdGo, eventArgs)
+            Exit Sub
+        End If
         If refNextForm(glbLevel).Name = "formAdvanced" Then
             glbNoSetup = False
         End If

@@ -162,6 +162,7 @@ Friend Class formChoosePracticeOrQuiz
 		' The designer Tag values "0" to "2" are the column index into the tables, so a button's
 		' Tag must match its cmdN position.
 		intBtn = CShort(cmd.Tag)
+		glbState = intNewState(glbLevel, intBtn)
 		' Change to next form.
 		
 		ChangeForms(Me, refNextForm(glbLevel, intBtn))
