@@ -10,6 +10,7 @@ Imports FSTutor.My.MyProject
 Friend Module TheProgram
     Public ReadOnly MciLog As String = IO.Path.Combine(IO.Path.GetTempPath(), "fstutor-tests-mci.log")
     Private home As Form
+    Private lastActivated As Form
 
     Private Sub Start()
         If home IsNot Nothing Then Return
@@ -31,6 +32,12 @@ Friend Module TheProgram
         ' The test host is not FSTutor.exe, so the video path that formHome_Load builds from the
         ' executable's folder is set again for the folder that holds the program's data.
         FSTutor.glbAnimation = AppDomain.CurrentDomain.BaseDirectory & "\data\2013-11-05TapeDX50.avi"
+        ' Notes each screen's activation after the screen's own Activated handler has run.
+        OnUi(Sub()
+                 For Each screen As Form In {Forms.formChoosePracticeOrQuiz, Forms.formCategory, Forms.formAdvanced, Forms.formResults, Forms.formQuickRefChart}
+                     AddHandler screen.Activated, Sub(sender, e) lastActivated = CType(sender, Form)
+                 Next
+             End Sub)
     End Sub
 
     ''' <summary>Runs a step on the program's thread and gives back its result.</summary>
@@ -59,8 +66,16 @@ Friend Module TheProgram
         Loop
     End Sub
 
+    ''' <summary>Starts a step that opens a message box, without waiting for it to end.</summary>
+    Public Sub Later(ByVal action As Action)
+        home.BeginInvoke(action)
+    End Sub
+
     Public Sub Click(ByVal button As Func(Of Object))
-        OnUi(Sub() button().PerformClick())
+        OnUi(Sub()
+                 lastActivated = Nothing
+                 button().PerformClick()
+             End Sub)
     End Sub
 
     ''' <summary>Types into the focused control, as the keyboard does.</summary>
@@ -86,9 +101,9 @@ Friend Module TheProgram
         IO.File.WriteAllText(MciLog, "")
     End Sub
 
-    ''' <summary>Waits until the screen is active, which runs its Activated handler.</summary>
+    ''' <summary>Waits until the screen was activated by the last click, and its Activated handler ran.</summary>
     Public Sub WaitActive(ByVal screen As Func(Of Form))
-        WaitFor(Function() Form.ActiveForm Is screen(), "an active screen")
+        WaitFor(Function() lastActivated Is screen(), "an active screen")
     End Sub
 
     ''' <summary>From the home screen: a level's button, then one of its activities.</summary>
@@ -106,7 +121,10 @@ Friend Module TheProgram
                     box = System.Windows.Forms.Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.Text = caption AndAlso f.Visible)
                     Return box IsNot Nothing
                 End Function, "the message box " & caption)
-        OnUi(Sub() box.Controls.OfType(Of Button).First(Function(b) b.Text.Replace("&", "") = button).PerformClick())
+        OnUi(Sub()
+                 lastActivated = Nothing
+                 box.Controls.OfType(Of Button).First(Function(b) b.Text.Replace("&", "") = button).PerformClick()
+             End Sub)
     End Sub
 
     Public Function MciLines() As String()

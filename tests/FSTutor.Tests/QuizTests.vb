@@ -1,0 +1,86 @@
+Imports FSTutor.My.MyProject
+
+Public Class QuizTests
+    ''' <summary>A level's Quiz, the typed number of words, then Go or a category.</summary>
+    Private Shared Sub StartQuiz(ByVal level As Func(Of Button), ByVal levelLabel As String, ByVal typed As String, ByVal start As Func(Of Button))
+        Choose(level, Function() Forms.formChoosePracticeOrQuiz.cmd2)
+        WaitActive(Function() Forms.formCategory)
+        Assert.Equal(levelLabel & " Quiz", OnUi(Function() Forms.formCategory.lblTitle.Text))
+        OnUi(Sub()
+                 Forms.formCategory.rb4.Checked = True
+                 Forms.formCategory.txtHowMany.Text = ""
+                 Forms.formCategory.txtHowMany.Focus()
+             End Sub)
+        Keys(typed)
+        Click(start)
+        WaitActive(Function() Forms.formAdvanced)
+        Assert.Equal(levelLabel & " Quiz", OnUi(Function() Forms.formAdvanced.lblTitle.Text))
+    End Sub
+
+    Private Shared Function BoxShows() As Boolean
+        Return OnUi(Function() System.Windows.Forms.Application.OpenForms.Cast(Of Form).Any(Function(f) f.Text = "Congratulations"))
+    End Function
+
+    ''' <summary>Plays a letter and answers it; the last answer of a quiz opens a message box.</summary>
+    Private Shared Sub AnswerLetter(Optional ByVal last As Boolean = False)
+        IO.File.WriteAllText(MciLog, "")
+        Click(Function() Forms.formAdvanced.cmdLeft)
+        Dim letter = PlayedWord()
+        If last Then
+            Later(Sub() SendKeys.SendWait(letter & "{ENTER}"))
+        Else
+            Keys(letter & "{ENTER}")
+            Assert.False(BoxShows())
+        End If
+    End Sub
+
+    <Fact>
+    Public Sub AQuizEndsAfterTheChosenNumberOfWordsEvenAfterOneWasQuit()
+        StartQuiz(Function() Forms.formHome.cmdAlphabet, "Alphabet", "x2y", Function() Forms.formCategory.cmdGo)
+        Assert.Equal(2, FSTutor.glbNumWords)
+        AnswerLetter()
+        Click(Function() Forms.formAdvanced.cmdBack)
+
+        StartQuiz(Function() Forms.formHome.cmdAlphabet, "Alphabet", "2", Function() Forms.formCategory.cmdGo)
+        AnswerLetter()
+        AnswerLetter(last:=True)
+        Answer("Congratulations", "No")
+        WaitFor(Function() Forms.formAdvanced.lblNumCorrect.Text & Forms.formAdvanced.lblNumIncorrect.Text = "00", "the quiz anew")
+        AnswerLetter()
+        AnswerLetter(last:=True)
+        Answer("Congratulations", "Yes")
+        WaitActive(Function() Forms.formResults)
+        Assert.Equal({"Alphabet Quiz", "2", "2"}, OnUi(Function() {Forms.formResults.lblTitle.Text, Forms.formResults.dgv.Rows(1).Cells(1).Value, Forms.formResults.dgv.Rows(2).Cells(1).Value}))
+        Assert.False(OnUi(Function() Forms.formResults.cmdBack.Visible))
+    End Sub
+
+    <Fact>
+    Public Sub AQuizWordIsRepeatedOnceOnly()
+        StartQuiz(Function() Forms.formHome.cmdAlphabet, "Alphabet", "5", Function() Forms.formCategory.cmdGo)
+        Click(Function() Forms.formAdvanced.cmdLeft)
+        Dim pairs = PlayedPairs()
+        IO.File.WriteAllText(MciLog, "")
+        Click(Function() Forms.formAdvanced.cmdRight)
+        Assert.Equal(pairs, PlayedPairs())
+        Assert.False(OnUi(Function() Forms.formAdvanced.cmdRight.Enabled))
+    End Sub
+
+    <Fact>
+    Public Sub ACategoryClickTakesTheChosenNumberAndAsksForAMissingOne()
+        StartQuiz(Function() Forms.formHome.cmdIntermediate, "Intermediate", "1", Function() Forms.formCategory.cat0)
+        Assert.Equal(1, FSTutor.glbNumWords)
+        Click(Function() Forms.formAdvanced.cmdLeft)
+        Later(Sub() Forms.formAdvanced.panelAnswerChoices.Controls.OfType(Of RadioButton).First().PerformClick())
+        Answer("Congratulations", "No")
+
+        Choose(Function() Forms.formHome.cmdAdvanced, Function() Forms.formChoosePracticeOrQuiz.cmd2)
+        WaitActive(Function() Forms.formCategory)
+        OnUi(Sub()
+                 Forms.formCategory.rb4.Checked = True
+                 Forms.formCategory.txtHowMany.Text = ""
+             End Sub)
+        Later(Sub() Forms.formCategory.cat0.PerformClick())
+        Answer("", "OK")
+        Assert.True(OnUi(Function() Forms.formCategory.Visible))
+    End Sub
+End Class
