@@ -5,7 +5,6 @@ Public Class AlphabetTests
         Choose(Function() Forms.formHome.cmdAlphabet, Function() Forms.formChoosePracticeOrQuiz.cmd1)
         WaitActive(Function() Forms.formAdvanced)
         Assert.Equal("Alphabet Practice", OnUi(Function() Forms.formAdvanced.lblTitle.Text))
-        IO.File.WriteAllText(MciLog, "")
     End Sub
 
     <Fact>

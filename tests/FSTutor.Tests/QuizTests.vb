@@ -12,6 +12,7 @@ Public Class QuizTests
                  Forms.formCategory.txtHowMany.Focus()
              End Sub)
         Keys(typed)
+        Assert.Equal(New String(typed.Where(AddressOf Char.IsDigit).ToArray()), OnUi(Function() Forms.formCategory.txtHowMany.Text))
         Click(start)
         WaitActive(Function() Forms.formAdvanced)
         Assert.Equal(levelLabel & " Quiz", OnUi(Function() Forms.formAdvanced.lblTitle.Text))

@@ -104,6 +104,8 @@ Friend Module TheProgram
     ''' <summary>Waits until the screen was activated by the last click, and its Activated handler ran.</summary>
     Public Sub WaitActive(ByVal screen As Func(Of Form))
         WaitFor(Function() lastActivated Is screen(), "an active screen")
+        ' What the device was sent while the screen opened (the video loading) is not a played word.
+        IO.File.WriteAllText(MciLog, "")
     End Sub
 
     ''' <summary>From the home screen: a level's button, then one of its activities.</summary>

@@ -1,0 +1,63 @@
+''' <summary>
+''' Exit ends the process, so these run the program as a child process, driven through the X
+''' server with xdotool and wmctrl as a user's mouse and window manager would.
+''' </summary>
+Public Class ExitTests
+    Private Shared Function Run(ByVal tool As String, ByVal arguments As String) As String
+        Dim info As New ProcessStartInfo(tool, arguments) With {.UseShellExecute = False, .RedirectStandardOutput = True}
+        Using p = Process.Start(info)
+            Dim output = p.StandardOutput.ReadToEnd()
+            p.WaitForExit()
+            Return output
+        End Using
+    End Function
+
+    Private Shared Sub ClickButton(ByVal text As String)
+        Dim window = Run("xdotool", "search --sync --onlyvisible --name ""^" & text & "$""").Split(ChrW(10))(0)
+        Run("xdotool", "mousemove --window " & window & " 10 10 click 1")
+    End Sub
+
+    <Theory>
+    <InlineData("button")>
+    <InlineData("window")>
+    Public Sub ExitClosesTheDeviceAndEndsTheProgram(ByVal how As String)
+        Dim log = IO.Path.Combine(IO.Path.GetTempPath(), "fstutor-tests-exit.log")
+        IO.File.WriteAllText(log, "")
+        Dim info As New ProcessStartInfo("mono", "FSTutor.exe") With {.UseShellExecute = False, .WorkingDirectory = AppDomain.CurrentDomain.BaseDirectory}
+        info.EnvironmentVariables("MCI_LOG") = log
+        info.EnvironmentVariables("MONO_IOMAP") = "all"
+        ' The tests' own program hides, so that only the child's windows are found and closed.
+        GoHome()
+        OnUi(Sub() FSTutor.My.MyProject.Forms.formHome.Hide())
+        Try
+            RunAndExit(info, how)
+        Finally
+            OnUi(Sub()
+                     FSTutor.My.MyProject.Forms.formHome.Show()
+                     FSTutor.My.MyProject.Forms.formHome.Activate()
+                 End Sub)
+        End Try
+        Dim lines = IO.File.ReadAllLines(log)
+        Assert.StartsWith("open ", lines(0))
+        Assert.Equal("close animation", lines.Last())
+    End Sub
+
+    Private Shared Sub RunAndExit(ByVal info As ProcessStartInfo, ByVal how As String)
+        Using program = Process.Start(info)
+            ClickButton("Alphabet")
+            ClickButton("Practice")
+            Dim deadline = DateTime.Now.AddSeconds(30)
+            Do Until IO.File.ReadAllText(info.EnvironmentVariables("MCI_LOG")).Contains("seek animation") OrElse DateTime.Now > deadline
+                Threading.Thread.Sleep(100)
+            Loop
+            If how = "button" Then
+                ClickButton("Exit Program")
+            Else
+                Run("wmctrl", "-c ""Fingerspelling Tutor by Brightwave Studio""")
+            End If
+            Dim ended = program.WaitForExit(20000)
+            If Not ended Then program.Kill()
+            Assert.True(ended)
+        End Using
+    End Sub
+End Class
