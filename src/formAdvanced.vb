@@ -394,7 +394,10 @@ Friend Class formAdvanced
                 intQuizResultsAnswer = MsgBox("your've finished the quiz!  Do you want to see how you did?", MsgBoxStyle.YesNo, "Congratulations")
 
                 If intQuizResultsAnswer = 6 Then
-
+                    ' Lets the closing box hand the activation back to this form before it hides;
+                    ' under Mono this form otherwise stays marked active, and its next visit
+                    ' never raises Activated.
+                    Application.DoEvents()
                     Globals.ChangeForms(Me, formResults)
                 Else
                     SetupNewQuiz()
