@@ -838,6 +838,7 @@ Friend Class formAdvanced
                     oopsCount2 = oopsCount2 + 1
                     If (oopsCount2 > 5) Then
                         optAnswers(optIndex).Text = word
+                        wordDictionary.Add(word, lengthOfWord)
                         optIndex = optIndex + 1
                     End If
                 End If

@@ -73,10 +73,14 @@ Public Class PracticeTests
 
         OpenCategory(Function() Forms.formHome.cmdIntermediate, "family")
         Assert.Equal("Intermediate Practice", OnUi(Function() Forms.formAdvanced.lblTitle.Text))
-        Dim word = PlayNext()
-        Assert.Contains(word, IO.File.ReadAllLines(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Vocab Categories", "family.txt")))
-        Assert.Contains(word, Choices())
-        Assert.Equal(4, Choices().Distinct().Count())
+        ' Most family words share no letter with enough others, so their choices are filled up anyhow.
+        For n = 1 To 4
+            Dim word = PlayNext()
+            Assert.Contains(word, IO.File.ReadAllLines(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Vocab Categories", "family.txt")))
+            Assert.Contains(word, Choices())
+            Assert.Equal(4, Choices().Distinct().Count())
+            ChooseAnswer(word)
+        Next
 
         OpenCategory(Function() Forms.formHome.cmdIntermediate, "mega list")
         Assert.Contains(PlayNext(), FSTutor.glbAllWordsList)
