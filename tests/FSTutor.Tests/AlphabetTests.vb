@@ -10,16 +10,13 @@ Public Class AlphabetTests
     <Fact>
     Public Sub PlayShowsALetterAndTypingItGivesTheFeedback()
         OpenPractice()
-        Click(Function() Forms.formAdvanced.cmdLeft)
-        Dim letter = PlayedWord()
+        Dim letter = PlayNext()
         Assert.Matches("^_[a-z] [a-z]_$", PlayedPairs())
         Keys(letter.ToUpper() & "{ENTER}")
         Assert.Equal("Correct   :-)", OnUi(Function() Forms.formAdvanced.lblFeedback.Text))
         Assert.Equal("1", OnUi(Function() Forms.formAdvanced.lblNumCorrect.Text))
 
-        IO.File.WriteAllText(MciLog, "")
-        Click(Function() Forms.formAdvanced.cmdLeft)
-        letter = PlayedWord()
+        letter = PlayNext()
         Dim wrong = If(letter = "a", "b", "a")
         Keys(wrong & "{ENTER}")
         Assert.Equal("Sorry -- it's " & letter, OnUi(Function() Forms.formAdvanced.lblFeedback.Text))

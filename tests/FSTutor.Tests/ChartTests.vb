@@ -19,8 +19,7 @@ Public Class ChartTests
 
         Choose(Function() Forms.formHome.cmdAlphabet, Function() Forms.formChoosePracticeOrQuiz.cmd1)
         WaitActive(Function() Forms.formAdvanced)
-        Click(Function() Forms.formAdvanced.cmdLeft)
-        Keys(PlayedWord() & "{ENTER}")
+        Keys(PlayNext() & "{ENTER}")
         Click(Function() Forms.formAdvanced.cmdQuickRefChart)
         GoBackFromChart(Function() Forms.formAdvanced)
         Assert.Equal({"Correct   :-)", "1", "0", "Next"}, OnUi(Function() {Forms.formAdvanced.lblFeedback.Text, Forms.formAdvanced.lblNumCorrect.Text, Forms.formAdvanced.lblNumIncorrect.Text, Forms.formAdvanced.cmdLeft.Text}))

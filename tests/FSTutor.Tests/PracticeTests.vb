@@ -9,12 +9,6 @@ Public Class PracticeTests
         Click(Function() Forms.formAdvanced.panelAnswerChoices.Controls.OfType(Of RadioButton).First(Function(o) o.Text = word))
     End Sub
 
-    Private Shared Function PlayNext() As String
-        IO.File.WriteAllText(MciLog, "")
-        Click(Function() Forms.formAdvanced.cmdLeft)
-        Return PlayedWord()
-    End Function
-
     Private Shared Sub OpenCategory(ByVal level As Func(Of Button), ByVal category As String)
         Choose(level, Function() Forms.formChoosePracticeOrQuiz.cmd1)
         WaitActive(Function() Forms.formCategory)

@@ -24,9 +24,7 @@ Public Class QuizTests
 
     ''' <summary>Plays a letter and answers it; the last answer of a quiz opens a message box.</summary>
     Private Shared Sub AnswerLetter(Optional ByVal last As Boolean = False)
-        IO.File.WriteAllText(MciLog, "")
-        Click(Function() Forms.formAdvanced.cmdLeft)
-        Dim letter = PlayedWord()
+        Dim letter = PlayNext()
         If last Then
             Later(Sub() SendKeys.SendWait(letter & "{ENTER}"))
         Else

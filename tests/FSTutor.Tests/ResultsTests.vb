@@ -11,9 +11,7 @@ Public Class ResultsTests
         WaitActive(Function() Forms.formAdvanced)
         Dim missed = "", given = ""
         For n = 1 To 3
-            IO.File.WriteAllText(MciLog, "")
-            Click(Function() Forms.formAdvanced.cmdLeft)
-            Dim word = PlayedWord()
+            Dim word = PlayNext()
             Dim answer = If(n = 2, OnUi(Function() Forms.formAdvanced.panelAnswerChoices.Controls.OfType(Of RadioButton).First(Function(o) o.Text <> word).Text), word)
             If n = 2 Then missed = word : given = answer
             Click(Function() Forms.formAdvanced.panelAnswerChoices.Controls.OfType(Of RadioButton).First(Function(o) o.Text = answer))

@@ -151,6 +151,13 @@ Friend Module TheProgram
         Return String.Join(" ", pairs)
     End Function
 
+    ''' <summary>Presses Play (or Next) and gives back the word that was played.</summary>
+    Public Function PlayNext() As String
+        IO.File.WriteAllText(MciLog, "")
+        Click(Function() Forms.formAdvanced.cmdLeft)
+        Return PlayedWord()
+    End Function
+
     ''' <summary>The word that the played pairs spell, without the rest position.</summary>
     Public Function PlayedWord() As String
         Return String.Concat(PlayedPairs().Split(" "c).Select(Function(p) p.Substring(1))).TrimEnd("_"c)
