@@ -31,8 +31,15 @@ Friend Class formResults
     Public Sub FillDataGrid()
         Dim i As Integer
         i = 0
-        ' The grid is rebuilt on each fill, so each row is added just before i indexes it.
+        ' The grid is rebuilt on each fill, so each row is added just before i indexes it. Its
+        ' font and padding come first, as the first visit fills it before the form loads. Each
+        ' row holds a line of that font, the padding and 6 pixels more, the least in which Mono
+        ' draws a cell's text; rows are not sized automatically, as Mono leaves the padding out.
         dgv.Rows.Clear()
+        dgv.Font = New Font("Trebuchet MS", 14, FontStyle.Regular)
+        dgv.DefaultCellStyle.Font = dgv.Font
+        dgv.DefaultCellStyle.Padding = New Padding(3, 5, 3, 5)
+        dgv.RowTemplate.Height = dgv.Font.Height + dgv.DefaultCellStyle.Padding.Vertical + 6
 
         dgv.Rows.Add()
         dgv.Rows(i).Cells(1).Value = "Your score"
@@ -79,9 +86,9 @@ Friend Class formResults
             dgv.Rows(i).Cells(2).Value = glbYourAnswer(1)
             rowheight = dgv.Font.Height
             ' Sizes the single missed-words row to fit one line per word plus half a line of
-            ' slack; e.g. 3 wrong with a 22-pixel font gives 3.5 × 22 + 0.5 = 77.5, stored as a
-            ' whole number.
-            dgv.Rows(i).Height = ((glbIncorrect + 0.5) * rowheight + 0.5)
+            ' slack, and the padding; e.g. 3 wrong with a 22-pixel font gives 3.5 × 22 + 0.5 =
+            ' 77.5, stored as a whole number, and 10 more.
+            dgv.Rows(i).Height = ((glbIncorrect + 0.5) * rowheight + 0.5) + dgv.DefaultCellStyle.Padding.Vertical
             For j = 2 To glbIncorrect
                 ' All misses go into one cell joined by line breaks, and the column's wrap style
                 ' shows them as separate lines.
@@ -89,8 +96,10 @@ Friend Class formResults
                 dgv.Rows(i).Cells(2).Value += Environment.NewLine & glbYourAnswer(j)
             Next
         Else
-            dgv.Height = 190
+            Panel1.Height = 190
         End If
+        ' Mono sizes the first column to its cells as rows are added, not as they are filled.
+        dgv.AutoResizeColumn(0)
 
     End Sub
 
@@ -117,11 +126,4 @@ Friend Class formResults
 	Private Sub cmdQuit_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdQuit.Click
 		ShutDown()
 	End Sub
-
-    Private Sub formResults_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
-        ' The row height in FillDataGrid is based on this font.
-        dgv.Font = New Font("Trebuchet MS", 14, FontStyle.Regular)
-        dgv.DefaultCellStyle.Padding = New Padding(3, 5, 3, 5)
-        dgv.AutoSizeRowsMode = DataGridViewAutoSizeRowsMode.AllCells
-    End Sub
 End Class
