@@ -392,12 +392,15 @@ Friend Class formAdvanced
                 ' Yes and it will be 7 if the user clicked No.
                 Dim intQuizResultsAnswer As Short
                 intQuizResultsAnswer = MsgBox("your've finished the quiz!  Do you want to see how you did?", MsgBoxStyle.YesNo, "Congratulations")
+                ' Under Mono this form stays marked active while the box is up. It waits to be the
+                ' active window again, so that leaving it deactivates it and its next visit
+                ' raises Activated.
+                Activate()
+                Do Until Form.ActiveForm Is Me
+                    Application.DoEvents()
+                Loop
 
                 If intQuizResultsAnswer = 6 Then
-                    ' Lets the closing box hand the activation back to this form before it hides;
-                    ' under Mono this form otherwise stays marked active, and its next visit
-                    ' never raises Activated.
-                    Application.DoEvents()
                     Globals.ChangeForms(Me, formResults)
                 Else
                     SetupNewQuiz()

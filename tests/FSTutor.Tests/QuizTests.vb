@@ -80,6 +80,6 @@ Public Class QuizTests
              End Sub)
         Later(Sub() Forms.formCategory.cat0.PerformClick())
         Answer("", "OK")
-        Assert.True(OnUi(Function() Forms.formCategory.Visible))
+        WaitFor(Function() Form.ActiveForm Is Forms.formCategory, "the screen active again")
     End Sub
 End Class
