@@ -51,6 +51,8 @@ Public Class QuizTests
         WaitActive(Function() Forms.formResults)
         Assert.Equal({"Alphabet Quiz", "2", "2"}, OnUi(Function() {Forms.formResults.lblTitle.Text, Forms.formResults.dgv.Rows(1).Cells(1).Value, Forms.formResults.dgv.Rows(2).Cells(1).Value}))
         Assert.False(OnUi(Function() Forms.formResults.cmdBack.Visible))
+        ' The quiz screen's next visit is set up anew.
+        StartQuiz(Function() Forms.formHome.cmdAlphabet, "Alphabet", "2", Function() Forms.formCategory.cmdGo)
     End Sub
 
     <Fact>
