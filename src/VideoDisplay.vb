@@ -123,6 +123,8 @@ startagain:
 
 LoadAVideoErrorHandler:
 
+        ' A device left open by a failed command is closed, so that its alias can be opened again.
+        If glbVideoLoaded Then retVal = mciSendString("close animation", 0, 0, 0)
         If i < 2 Then GoTo startagain
 
         VB.MsgBox("Problems with video drivers.  Contact User Support")

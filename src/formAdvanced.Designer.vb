@@ -38,6 +38,7 @@
 	Public WithEvents lblCorrect As System.Windows.Forms.Label
 	Public WithEvents Line2 As Microsoft.VisualBasic.PowerPacks.LineShape
 	Public WithEvents Line1 As Microsoft.VisualBasic.PowerPacks.LineShape
+	Public WithEvents ShapeContainer1 As Microsoft.VisualBasic.PowerPacks.ShapeContainer
 	Public WithEvents lblTitle As System.Windows.Forms.Label
 	'NOTE: The following procedure is required by the Windows Form Designer
 	'It can be modified using the Windows Form Designer.
@@ -46,6 +47,7 @@
         Me.components = New System.ComponentModel.Container
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(formAdvanced))
         Me.ToolTip1 = New System.Windows.Forms.ToolTip(Me.components)
+        Me.ShapeContainer1 = New Microsoft.VisualBasic.PowerPacks.ShapeContainer
         Me.Line3 = New Microsoft.VisualBasic.PowerPacks.LineShape
         Me.Line2 = New Microsoft.VisualBasic.PowerPacks.LineShape
         Me.Line1 = New Microsoft.VisualBasic.PowerPacks.LineShape
@@ -77,6 +79,16 @@
         CType(Me.sldSpeedControl, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.panelAnswerChoices.SuspendLayout()
         Me.SuspendLayout()
+        '
+        'ShapeContainer1
+        '
+        Me.ShapeContainer1.Location = New System.Drawing.Point(0, 0)
+        Me.ShapeContainer1.Margin = New System.Windows.Forms.Padding(0)
+        Me.ShapeContainer1.Name = "ShapeContainer1"
+        Me.ShapeContainer1.Shapes.AddRange(New Microsoft.VisualBasic.PowerPacks.Shape() {Me.Line3, Me.Line2, Me.Line1})
+        Me.ShapeContainer1.Size = New System.Drawing.Size(994, 699)
+        Me.ShapeContainer1.TabIndex = 26
+        Me.ShapeContainer1.TabStop = False
         '
         'Line3
         '
@@ -474,6 +486,7 @@
         Me.Controls.Add(Me.lblCorrect)
         Me.Controls.Add(Me.lblTitle)
         Me.Controls.Add(Me.sldSpeedControl)
+        Me.Controls.Add(Me.ShapeContainer1)
         Me.Cursor = System.Windows.Forms.Cursors.Default
         Me.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)

@@ -403,14 +403,16 @@ Friend Class formAdvanced
                 If intQuizResultsAnswer = 6 Then
                     Globals.ChangeForms(Me, formResults)
                 Else
+                    ' The new quiz starts with its counts and results button hidden.
                     SetupNewQuiz()
+                    txtEnter.Enabled = False
+                    Exit Sub
                 End If
 
             End If
         End If
 
-        ' These lines run after every answer, including right after SetupNewQuiz in the branch
-        ' above.
+        ' These lines run after every answer but the one that ends a quiz anew.
         txtEnter.Enabled = False
         lblNumCorrect.Text = CStr(glbCorrect)
         lblNumIncorrect.Text = CStr(glbIncorrect)
@@ -428,8 +430,10 @@ Friend Class formAdvanced
     '*Here is where the Feedback message is ramped up
     Private Sub CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles opt1.CheckedChanged, opt0.CheckedChanged, opt2.CheckedChanged, opt3.CheckedChanged
         ' CheckedChanged also fires when a button is unchecked, including the Checked = False
-        ' resets in SetupForm and cmdLeft_Click. Only the newly checked button is evaluated.
-        If eventSender.Checked Then
+        ' resets in SetupForm and cmdLeft_Click. Only the newly checked button is evaluated, and
+        ' only while the word awaits its answer (Play made this button Repeat; answering makes
+        ' it Next), so another choice after the answer scores nothing.
+        If eventSender.Checked And cmdLeft.Text = "Repeat" Then
             Dim Cast_eventSender As RadioButton = eventSender
             Dim index As Short = Cast_eventSender.Tag
             ' The chosen word is read from the button's Text, which FillMultipleChoiceOptions

@@ -4,6 +4,7 @@ Friend Class formCategory
 	Inherits System.Windows.Forms.Form
 	Dim moreCategories As Short
     Dim isInitializing As Boolean = True
+    Dim isSetUp As Boolean = False
     Dim strNumWords(4, 3) As Short
     Dim boolVisCategories(4) As Boolean
     Dim currentCategories(3) As Short
@@ -80,6 +81,10 @@ Friend Class formCategory
     End Sub
     Private Sub formCategory_Activated(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Activated
         Dim i As Short
+        ' A visit is set up once. Regaining focus (after a message box or another window) keeps
+        ' the categories shown and the number chosen or typed.
+        If isSetUp Then Exit Sub
+        isSetUp = True
         ' The control arrays are filled only on the first activation after Load, then reused.
         If isInitializing Then
             rbNumberOfQuestions(0) = rb1
@@ -112,8 +117,9 @@ Friend Class formCategory
         PanelLeft.Left = lblHowMany.Left + 107
         For i = 0 To 3
             rbNumberOfQuestions(i).Checked = False
-            ' strNumWords is Short, so " 10" was stored as 10 and the text becomes "10".
-            rbNumberOfQuestions(i).Text = CStr(strNumWords(glbLevel, i))
+            ' strNumWords is Short, so " 10" was stored as 10 and the text becomes "10". The fourth
+            ' button has no number of its own: it stands for the box beside it.
+            If i < 3 Then rbNumberOfQuestions(i).Text = CStr(strNumWords(glbLevel, i))
             rbNumberOfQuestions(i).Enabled = True
             rbNumberOfQuestions(i).Visible = True
         Next i
@@ -161,6 +167,10 @@ Friend Class formCategory
             End If
         End If
         isInitializing = False
+    End Sub
+    Private Sub formCategory_VisibleChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.VisibleChanged
+        ' Leaving the form lets its next visit be set up anew.
+        If Not Visible Then isSetUp = False
     End Sub
     Private Sub cmdHome_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdHome.Click
 

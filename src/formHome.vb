@@ -145,8 +145,8 @@ Friend Class formHome
 	End Sub
 
 	Private Sub GetVocabulary()
-		' Any error, such as a missing vocabulary file, jumps to L0 and silently skips every later
-		' loading step.
+		' Any error, such as a missing vocabulary file, jumps to L0, which skips every later loading
+		' step, closes the files left open and tells the user.
 		On Error GoTo L0
 		'initialize global category lists
 		
@@ -163,6 +163,8 @@ Friend Class formHome
 		' table and the list sized from glbAllWordsCount.
 		GetMyFirstFingerspellerWords()
 L0:
+		FileClose()
+		If Err.Number <> 0 Then MsgBox(Err.Description)
 	End Sub
 	
 	Private Sub GetCategories()

@@ -36,6 +36,9 @@ Public Class PracticeTests
         ChooseAnswer(Choices().First(Function(o) o <> word))
         Assert.Equal("Sorry -- it's " & word, OnUi(Function() Forms.formAdvanced.lblFeedback.Text))
         Assert.Equal({"1", "1"}, OnUi(Function() {Forms.formAdvanced.lblNumCorrect.Text, Forms.formAdvanced.lblNumIncorrect.Text}))
+        ' Another choice after the answer scores nothing.
+        ChooseAnswer(word)
+        Assert.Equal({"Sorry -- it's " & word, "1", "1"}, OnUi(Function() {Forms.formAdvanced.lblFeedback.Text, Forms.formAdvanced.lblNumCorrect.Text, Forms.formAdvanced.lblNumIncorrect.Text}))
     End Sub
 
     <Fact>

@@ -44,7 +44,7 @@ Public Class QuizTests
         AnswerLetter()
         AnswerLetter(last:=True)
         Answer("Congratulations", "No")
-        WaitFor(Function() Forms.formAdvanced.lblNumCorrect.Text & Forms.formAdvanced.lblNumIncorrect.Text = "00", "the quiz anew")
+        WaitFor(Function() Forms.formAdvanced.lblNumCorrect.Text & Forms.formAdvanced.lblNumIncorrect.Text = "" And Not Forms.formAdvanced.cmdHow.Visible, "the quiz anew")
         AnswerLetter()
         AnswerLetter(last:=True)
         Answer("Congratulations", "Yes")
@@ -80,8 +80,25 @@ Public Class QuizTests
                  Forms.formCategory.rb4.Checked = True
                  Forms.formCategory.txtHowMany.Text = ""
              End Sub)
+        Dim shown = OnUi(Function() {Forms.formCategory.cat0.Text, Forms.formCategory.cat1.Text, Forms.formCategory.cat2.Text})
         Later(Sub() Forms.formCategory.cat0.PerformClick())
         Answer("", "OK")
         WaitFor(Function() Form.ActiveForm Is Forms.formCategory, "the screen active again")
+
+        ' Another window comes and goes: the screen, active again, keeps the categories and the choice.
+        Dim activations = 0
+        Dim count As EventHandler = Sub() activations += 1
+        Dim other As Form = Nothing
+        OnUi(Sub()
+                 AddHandler Forms.formCategory.Activated, count
+                 other = New Form()
+                 other.Show()
+             End Sub)
+        WaitFor(Function() Form.ActiveForm Is other, "another window")
+        OnUi(Sub() other.Close())
+        WaitFor(Function() activations > 0, "the screen activated again")
+        OnUi(Sub() RemoveHandler Forms.formCategory.Activated, count)
+        Assert.Equal(shown, OnUi(Function() {Forms.formCategory.cat0.Text, Forms.formCategory.cat1.Text, Forms.formCategory.cat2.Text}))
+        Assert.True(OnUi(Function() Forms.formCategory.rb4.Checked AndAlso Forms.formCategory.txtHowMany.Text = ""))
     End Sub
 End Class
