@@ -94,7 +94,6 @@ Module Globals
     'initialize all the variables that have to do with video speed and time
     Public Sub InitializeVideoVariables()
 
-        Dim APath As String
         glbVideoLoaded = False
         glbSpeedMin = 0
         glbSpeedMax = 20
@@ -110,26 +109,15 @@ Module Globals
     ''' then builds a frame table that gives every ordered letter pair its own segment on the tape.
     ''' </summary>
     Public Sub FillStartTimes()
-        Dim version As String
         Dim words() As String
         Dim line As String
-        Dim Af As Integer
-        Dim a As Integer
-        Dim x As Integer
-        Dim temp As Integer
+        Dim position As Integer
         Dim longestWordLettersInTape As Integer
         Dim longestWordRepeats As Integer
         Dim i As Integer
         Dim j As Integer
-        Dim counter As Integer
-        Dim letterNum As Integer
-        Dim letter As String
-        Dim letterNum1 As Integer
-        Dim letter1 As String
         Dim timeElapsed As Integer
-        Dim numPairs As Integer
-        Dim asmbly As System.Reflection.Assembly = Nothing
-        asmbly = System.Reflection.Assembly.GetExecutingAssembly()
+        Dim asmbly As System.Reflection.Assembly = System.Reflection.Assembly.GetExecutingAssembly()
         Dim fileName As String = "FSTutor.timingsEdited.txt"
 
         ' GetManifestResourceStream returns Nothing when no embedded resource has this name, so a
@@ -179,33 +167,30 @@ Module Globals
                 ReDim glbStartTimes(glbNumberOfLetters, glbNumberOfLetters)
                 ReDim glbTimeElapsed(glbNumberOfLetters, glbNumberOfLetters)
 
-                numPairs = glbNumberOfLetters * glbNumberOfLetters
                 strmrd.Close()
 
             End Using
         End Using
 
-        ' temp is the running frame position. Segments are placed in the order (i,i), then (i,j)
+        ' position runs along the tape in frames. Segments are placed in the order (i,i), then (i,j)
         ' followed by (j,i) for each j above i. With letters a and b of lengths 6 and 8 and a
         ' transition of 4: (a,a) is 0 to 9, (a,b) is 10 to 19, (b,a) starts at 20 and lasts 12,
         ' and (b,b) starts at 32.
-        temp = 0
+        position = 0
         For i = 0 To glbNumberOfLetters - 1
-            letter = glbAlphabet(i)
             For j = i To glbNumberOfLetters - 1
-                letter1 = glbAlphabet(j)
                 ' A pair segment is the first letter's own length plus one transition.
                 timeElapsed = glbSingleLetterLength(i) + glbTransitionLength
-                glbStartTimes(i, j) = temp
+                glbStartTimes(i, j) = position
                 glbTimeElapsed(i, j) = timeElapsed
-                temp = temp + timeElapsed
+                position = position + timeElapsed
 
                 ' A same-letter pair has only one order, so the diagonal is stored once.
                 If i <> j Then
                     timeElapsed = glbSingleLetterLength(j) + glbTransitionLength
-                    glbStartTimes(j, i) = temp
+                    glbStartTimes(j, i) = position
                     glbTimeElapsed(j, i) = timeElapsed
-                    temp = temp + timeElapsed
+                    position = position + timeElapsed
                 End If
 
             Next
@@ -294,7 +279,6 @@ Module Globals
 
     Public Sub ShutDown()
         Dim lRet As Integer
-        Dim lRet1 As Long
         ' The MCI device is closed before End, because End stops the process at once without
         ' raising form closing events.
         lRet = mciSendString("close animation", 0, 0, 0)

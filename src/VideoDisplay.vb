@@ -13,7 +13,7 @@ Module VideoDisplay
     ''' </summary>
     Public Declare Function GetCurrentTime Lib "kernel32" Alias "GetTickCount" () As Integer
 
-    Public Declare Function Sleep Lib "kernel32" (ByVal tickcount As Short) As Integer
+    Public Declare Function Sleep Lib "kernel32" (ByVal milliseconds As Short) As Integer
 
     ''' <summary>
     ''' Playback rate in thousandths of normal speed. It reaches the device only when a "set
@@ -71,8 +71,7 @@ startagain:
 
         'Attempts to open the given multimedia file.
         mciString = "open """ & filename & """ Type mpegVideo Alias animation parent " & strName
-        Dim long1 As Long = 0
-        retVal = mciSendString(mciString, 0, long1, IntPtr.Zero)
+        retVal = mciSendString(mciString, 0, 0, 0)
 
         If retVal Then
             ShowError("1", mciString, retVal)
@@ -83,18 +82,16 @@ startagain:
 
         'This mciString puts it in the right place with the right height and width
         mciString = "put animation window at " + CStr(xTop) + " " + CStr(yTop) + " 480 480"
-        Dim long2 As Long = 0
         ' The video window is fixed at 480 by 480 pixels, placed at xTop and yTop.
-        retVal = mciSendString(mciString, 0, long2, 0)
+        retVal = mciSendString(mciString, 0, 0, 0)
         If retVal Then
             ShowError("1", mciString, retVal)
             GoTo LoadAVideoErrorHandler
         End If
 
-        Dim long3 As Long = 0
         ' All later seek and play positions, including those from glbStartTimes, are frame
         ' numbers, so this command must come before the first seek.
-        retVal = mciSendString("set animation time format frames", 0, long3, 0)
+        retVal = mciSendString("set animation time format frames", 0, 0, 0)
         If retVal Then
             ShowError("2", "set animation time format frames", retVal)
             GoTo LoadAVideoErrorHandler
@@ -102,8 +99,7 @@ startagain:
 
         'The Speed can be set earlier by calling SetVideoSpeed routine.
         mciString = "set animation speed " & VideoSpeed
-        Dim long4 As Long = 0
-        retVal = mciSendString(mciString, 0, long4, 0)
+        retVal = mciSendString(mciString, 0, 0, 0)
         If retVal Then
             ShowError("4", mciString, retVal)
             GoTo LoadAVideoErrorHandler
@@ -111,8 +107,7 @@ startagain:
 
         ' The idle frame is the start of the pair from the last letter to the first.
         Start = glbStartTimes(glbNumberOfLetters - 1, 0)
-        Dim long5 As Long = 0
-        retVal = mciSendString("seek animation to " & Start, 0, long5, 0)
+        retVal = mciSendString("seek animation to " & Start, 0, 0, 0)
         If retVal Then
             ShowError("5", "seek animation to " & Start, retVal)
             GoTo LoadAVideoErrorHandler
@@ -142,14 +137,11 @@ LoadAVideoErrorHandler:
         ' sldrMax must not be zero. With sldrCurrent 10 and sldrMax 20, VideoSpeed is 2930 × 0.5 +
         ' 70 = 1535. A value of 0 gives 70, and sldrCurrent equal to sldrMax gives 3000.
         glbSpeedCurrent = sldrCurrent
-        Dim avgSldr As Double
         'this sets videoSpeed between 70 and 3000
         VideoSpeed = CShort((((2930 * (sldrCurrent / sldrMax))) + 70))
         ' With 15 frames per letter, 1.535 × 30 / 15 = 3.07 letters per second. The new speed
         ' reaches the device on the next GetFrames call.
         glbLettersPerSecond = (VideoSpeed / 1000) * (30 / glbFramesPerLetter)
-
-        avgSldr = (sldrMin + sldrMax) / 2
 
         Dim rndLettersPerSecond As Double
 
@@ -189,7 +181,7 @@ LoadAVideoErrorHandler:
 
     Public Sub GetFrames(ByRef theWord As String)
 
-        Dim lRet, PadFiveSubscript, startPos, stopPos, padFivesPerLetter As Integer
+        Dim lRet, PadFiveSubscript, startPos, stopPos As Integer
         Dim i, wordLength, leftIndex, rightIndex, indexi As Short
         glbSpeedOfLastWord = glbLettersPerSecond
 

@@ -50,13 +50,6 @@ Friend Class formAdvanced
         '-------------
         ' Animation control set up
         '-------------
-        Dim lblBottom As Short                  ' Y axis soft boundary on the control panel
-
-        lblBottom = lblType.Top
-
-        Dim btnsRightSide As Short              ' For vertical alignment of buttons
-        btnsRightSide = cmdRight.Left + 1.25 * cmdRight.Width
-
         LoadAVideo(Me, glbAnimation, 480, 100)
         ChangeSpeed(sldSpeedControl.Minimum, sldSpeedControl.Maximum, sldSpeedControl.Value)
         PositionTape("_")
@@ -434,11 +427,10 @@ Friend Class formAdvanced
         ' only while the word awaits its answer (Play made this button Repeat; answering makes
         ' it Next), so another choice after the answer scores nothing.
         If eventSender.Checked And cmdLeft.Text = "Repeat" Then
-            Dim Cast_eventSender As RadioButton = eventSender
-            Dim index As Short = Cast_eventSender.Tag
+            Dim chosenButton As RadioButton = eventSender
             ' The chosen word is read from the button's Text, which FillMultipleChoiceOptions
             ' filled.
-            wordEntered = Cast_eventSender.Text
+            wordEntered = chosenButton.Text
             EvaluateNShowFeedback(wordEntered)
         End If
     End Sub
@@ -446,8 +438,6 @@ Friend Class formAdvanced
     ' --- CLICK --------------------------
     '(Play / Next / Repeat / Enter button)
     Private Sub cmdLeft_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdLeft.Click
-
-        Dim iCounter As Short
 
         ' -------------
         ' A little bit of a hack given how the command buttons work in Display Mode.
