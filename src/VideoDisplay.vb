@@ -170,7 +170,7 @@ LoadAVideoErrorHandler:
         lRet = mciSendString("play animation from " & start & " to " & start + 1 & " wait", 0, 0, 0)
         Dim rndLettersPerSecond As Double
 
-        rndLettersPerSecond = (CShort(glbLettersPerSecond * 100) / 100)
+        rndLettersPerSecond = CShort(glbLettersPerSecond * 100) / 100
 
         formAdvanced1.lblLettersPerSecond.Text = CStr(rndLettersPerSecond) & speedMetric
 

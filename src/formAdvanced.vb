@@ -226,11 +226,11 @@ Friend Class formAdvanced
 
         Select Case glbLevel
             Case 1
-                lblType.Text = ("Which letter is it?")
+                lblType.Text = "Which letter is it?"
                 txtEnter.TextAlign = HorizontalAlignment.Center
             Case 3
                 If glbState = 0 Then
-                    lblType.Text = ("Type a word")
+                    lblType.Text = "Type a word"
                 Else
                     cmdRight.Visible = False
                     cmdRight.Text = "Show again"
@@ -238,7 +238,7 @@ Friend Class formAdvanced
                 End If
             Case 4
                 If glbState = 2 Then
-                    lblType.Text = ("Type the word")
+                    lblType.Text = "Type the word"
                 End If
         End Select
 
@@ -532,7 +532,7 @@ Friend Class formAdvanced
         Else 'Else the button caption = Enter
             '(A word has been entered by the user)
 
-            wordEntered = (LCase(txtEnter.Text))
+            wordEntered = LCase(txtEnter.Text)
             EvaluateNShowFeedback(wordEntered)
             ' ---------------------------
 
@@ -647,7 +647,7 @@ Friend Class formAdvanced
         ' wordSelected is the word selected by the user
 
         If wordSelected = word Then
-            lblFeedback.Text = ("Correct   :-)")
+            lblFeedback.Text = "Correct   :-)"
             lblFeedback.TextAlign = ContentAlignment.TopRight
 
             glbCorrect = glbCorrect + 1
@@ -656,7 +656,7 @@ Friend Class formAdvanced
 
             'Code block that fills in the WordsMissed and YourAnswer lists
             FillWordsMissedList()
-            lblFeedback.Text = ("Sorry -- it's " & word)
+            lblFeedback.Text = "Sorry -- it's " & word
 
         End If
 

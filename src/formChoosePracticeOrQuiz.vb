@@ -20,16 +20,16 @@ Friend Class formChoosePracticeOrQuiz
 	
 	
 	Private Sub cmdHelp_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdHelp.Click
-		Dim strTemp As String
+		Dim strHelpTopic As String
 		
-		strTemp = glbLevelLabels(CShort(glbLevel))
+		strHelpTopic = glbLevelLabels(glbLevel)
 		' Level 2 uses a fixed help page name instead of its level label.
 		If glbLevel = 2 Then
-			strTemp = "MyFirstFingerspeller"
+			strHelpTopic = "MyFirstFingerspeller"
 		End If
-		' For example, label "Beginner" gives "BeginnerMain.htm".
-		strTemp = strTemp & "Main.htm"
-		ShowHelp((strTemp))
+		' For example, label "Alphabet" gives "AlphabetMain.htm".
+		strHelpTopic = strHelpTopic & "Main.htm"
+		ShowHelp(strHelpTopic)
 	End Sub
 	
 	Private Sub formChoosePracticeOrQuiz_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
@@ -134,7 +134,7 @@ Friend Class formChoosePracticeOrQuiz
 		glbNoSetup = False
 		glbNumWords = 0
 		refFormBeforeQuickReference = Me
-		lblTitle.Text = glbLevelLabels(CShort(glbLevel))
+		lblTitle.Text = glbLevelLabels(glbLevel)
 		' Refilled on every activation, not in Load, because the level may differ each time this
 		' form is shown again.
 		For i = 0 To 2

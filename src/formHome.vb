@@ -83,25 +83,25 @@ Friend Class formHome
 	Private Sub cmdAlphabet_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdAlphabet.Click
 		' glbLevel 1 to 4 selects entries in glbLevelLabels and the first index of glbHelpTopics.
 		glbLevel = 1
-		ChangeForms((Me), formChoosePracticeOrQuiz)
+		ChangeForms(Me, formChoosePracticeOrQuiz)
 	End Sub
 	
 	' Event handler for My First Fingerspeller mode button
 	Private Sub cmdMyFirstFingerspeller_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdMyFirstFingerspeller.Click
 		glbLevel = 2
-		ChangeForms((Me), formChoosePracticeOrQuiz)
+		ChangeForms(Me, formChoosePracticeOrQuiz)
 	End Sub
 	
 	' Event handler for Intermediate mode button
 	Private Sub cmdIntermediate_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdIntermediate.Click
 		glbLevel = 3
-		ChangeForms((Me), formChoosePracticeOrQuiz)
+		ChangeForms(Me, formChoosePracticeOrQuiz)
 	End Sub
 	
 	' Event handler for Advanced mode button
 	Private Sub cmdAdvanced_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdAdvanced.Click
 		glbLevel = 4
-		ChangeForms((Me), formChoosePracticeOrQuiz)
+		ChangeForms(Me, formChoosePracticeOrQuiz)
 	End Sub
 	
 	Private Sub InitializeVariables()
