@@ -22,7 +22,8 @@ Module VideoDisplay
     Public VideoSpeed As Short
 
     ''' <summary>
-    ''' constSlow and constFast match the 70 and 3000 bounds that ChangeSpeed produces.
+    ''' constSlow and constFast are the bounds that ChangeSpeed produces, and constMedium is normal
+    ''' speed.
     ''' </summary>
     Private Const constSlow As Short = 70
     Private Const constMedium As Short = 1000
@@ -137,11 +138,11 @@ LoadAVideoErrorHandler:
         ' sldrMax must not be zero. With sldrCurrent 10 and sldrMax 20, VideoSpeed is 2930 × 0.5 +
         ' 70 = 1535. A value of 0 gives 70, and sldrCurrent equal to sldrMax gives 3000.
         glbSpeedCurrent = sldrCurrent
-        'this sets videoSpeed between 70 and 3000
-        VideoSpeed = CShort((((2930 * (sldrCurrent / sldrMax))) + 70))
+        'this sets videoSpeed between constSlow and constFast
+        VideoSpeed = CShort((constFast - constSlow) * (sldrCurrent / sldrMax) + constSlow)
         ' With 15 frames per letter, 1.535 × 30 / 15 = 3.07 letters per second. The new speed
         ' reaches the device on the next GetFrames call.
-        glbLettersPerSecond = (VideoSpeed / 1000) * (30 / glbFramesPerLetter)
+        glbLettersPerSecond = (VideoSpeed / constMedium) * (30 / glbFramesPerLetter)
 
         Dim rndLettersPerSecond As Double
 

@@ -184,7 +184,7 @@ Friend Class formAdvanced
         ' Check to see that the Alphabet Refrence Chart button should be visible
         ' -------------
         cmdQuickRefChart.Visible = False
-        If glbLevel = 1 And glbState = 1 Then
+        If glbLevel = constAlphabet And glbState = constPractice Then
             cmdQuickRefChart.Visible = True
         End If
 
@@ -197,7 +197,7 @@ Friend Class formAdvanced
         ' ------------------------------
         ' Local level-specific and/or state-specific captioning
         ' ------------------------------
-        If glbLevel = 3 And glbState = 0 Then
+        If glbLevel = constIntermediate And glbState = constDemo Then
             lblTitle.Text = "Demonstration"
             cmdRight.Text = "Repeat"
             cmdRight.Enabled = False
@@ -225,19 +225,19 @@ Friend Class formAdvanced
         cmdRight.Visible = True
 
         Select Case glbLevel
-            Case 1
+            Case constAlphabet
                 lblType.Text = "Which letter is it?"
                 txtEnter.TextAlign = HorizontalAlignment.Center
-            Case 3
-                If glbState = 0 Then
+            Case constIntermediate
+                If glbState = constDemo Then
                     lblType.Text = "Type a word"
                 Else
                     cmdRight.Visible = False
                     cmdRight.Text = "Show again"
                     cmdRight.Font = FontChangeSize(cmdRight.Font, 14)
                 End If
-            Case 4
-                If glbState = 2 Then
+            Case constAdvanced
+                If glbState = constQuiz Then
                     lblType.Text = "Type the word"
                 End If
         End Select
@@ -253,11 +253,11 @@ Friend Class formAdvanced
         ' Default label should be "Back"
 
         Select Case glbState
-            Case 0      ' Training Mode
+            Case constDemo
                 cmdBack.Text = "Back"
-            Case 1      ' Practice Mode
+            Case constPractice
                 cmdBack.Text = "I Quit"
-            Case 2      ' Quiz
+            Case constQuiz
                 cmdBack.Text = "I Quit"
         End Select
 
@@ -286,10 +286,10 @@ Friend Class formAdvanced
 
         ' Levels 1 and 4 take a typed answer. Levels 2 and 3 get the four choices through
         ' IsMultipleChoice.
-        If glbLevel = 1 Then
+        If glbLevel = constAlphabet Then
             result = True
         End If
-        If glbLevel = 4 Then
+        If glbLevel = constAdvanced Then
             result = True
         End If
         Return result
@@ -356,12 +356,12 @@ Friend Class formAdvanced
         ' to show to the user for this state of the quiz
         ' -----------------------------------
 
-        If glbState = 1 Then
+        If glbState = constPractice Then
             ' In practice each answer adds one to glbNumWords. The quiz below ends only when
             ' glbnumWordsCounter reaches exactly that count.
             glbNumWords = glbNumWords + 1  ' For flexible number of words
 
-        ElseIf glbState = 2 Then
+        ElseIf glbState = constQuiz Then
 
             glbnumWordsCounter = glbnumWordsCounter + 1
 
@@ -381,8 +381,6 @@ Friend Class formAdvanced
                 'If the user wants to see his/her results, go to the Results Page.
                 'If the user does NOT want to see his/her results, the quiz is set up anew.
 
-                ' The value of intQuizResultsAnswer will be 6 if the user clicked
-                ' Yes and it will be 7 if the user clicked No.
                 Dim intQuizResultsAnswer As Short
                 intQuizResultsAnswer = MsgBox("your've finished the quiz!  Do you want to see how you did?", MsgBoxStyle.YesNo, "Congratulations")
                 ' Under Mono this form stays marked active while the box is up. It waits to be the
@@ -393,7 +391,7 @@ Friend Class formAdvanced
                     Application.DoEvents()
                 Loop
 
-                If intQuizResultsAnswer = 6 Then
+                If intQuizResultsAnswer = MsgBoxResult.Yes Then
                     Globals.ChangeForms(Me, formResults)
                 Else
                     ' The new quiz starts with its counts and results button hidden.
@@ -444,7 +442,7 @@ Friend Class formAdvanced
         ' 99% of the time it works very well in my thinking, but for the demo mode this
         ' logic can break -- we always change the button from Repeat = Play -> Repeat
         ' -------------
-        If glbLevel = 3 And glbState = 0 Then
+        If glbLevel = constIntermediate And glbState = constDemo Then
             ' The demonstration returns before the caption logic, so cmdLeft's caption never
             ' changes there.
             PlayDemo()
@@ -507,7 +505,7 @@ Friend Class formAdvanced
 
             ' Multiple-choice levels turn this button into Repeat, and typed-answer levels turn it
             ' into Enter.
-            If glbLevel = 3 Or glbLevel = 2 Then
+            If glbLevel = constIntermediate Or glbLevel = constMyFirstFingerspeller Then
                 cmdLeft.Text = "Repeat"
                 cmdLeft.Enabled = True
             Else
@@ -521,7 +519,7 @@ Friend Class formAdvanced
 
             ' In the quiz one replay is allowed. glbCounter is shared with cmdRight's replay, so
             ' either button uses it up.
-            If glbState = 2 Then
+            If glbState = constQuiz Then
                 If glbCounter >= 1 Then
                     cmdLeft.Enabled = False
                 End If
@@ -565,7 +563,7 @@ Friend Class formAdvanced
 
         '(This is the Change Button for Demo Mode)
 
-        If glbLevel = 3 And glbState = 0 Then
+        If glbLevel = constIntermediate And glbState = constDemo Then
             PlayDemo()
             Return
         End If
@@ -576,7 +574,7 @@ Friend Class formAdvanced
         Else
             glbCounter = glbCounter + 1 'Show the word again
 
-            If glbState = 2 Then
+            If glbState = constQuiz Then
                 If glbCounter >= 1 Then
                     cmdRight.Enabled = False
                 End If
@@ -719,11 +717,11 @@ Friend Class formAdvanced
             ' Set the range of indecies based on the level
             ' -------------------------
             Select Case glbLevel
-                Case 1
+                Case constAlphabet
                     maxIndex = Len(glbSubsetOfLetters) - 1
-                Case 2
+                Case constMyFirstFingerspeller
                     maxIndex = glbMyFirstFingerSpellerCount - 1
-                Case 3, 4
+                Case constIntermediate, constAdvanced
                     maxIndex = glbCategoryWordListCount(glbselectedCategory) - 1
             End Select
             randIndex = RandomChoice(0, maxIndex)
@@ -731,13 +729,13 @@ Friend Class formAdvanced
             ' Extract a word from the word list
             ' ------------
             Select Case glbLevel
-                Case 1
+                Case constAlphabet
                     ' Mid is 1-based, so index 0 picks the first letter of glbSubsetOfLetters. The tape
                     ' holds lower-case letters only.
                     word = LCase(Mid(glbSubsetOfLetters, randIndex + 1, 1))
-                Case 2
+                Case constMyFirstFingerspeller
                     word = glbMyFirstFingerSpellerList(randIndex)
-                Case 3, 4
+                Case constIntermediate, constAdvanced
                     ' The last category index draws from glbAllWordsList instead of glbCategories.
                     If glbselectedCategory = glbnCategories - 1 Then
                         word = glbAllWordsList(randIndex)
@@ -910,7 +908,7 @@ Friend Class formAdvanced
         ' --------------------------------------
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
         Dim keyChar As String
-        If glbLevel = 1 Then
+        If glbLevel = constAlphabet Then
             KeyAscii = ProcessAlphabetKeyPress(KeyAscii)
         Else
             ' -----------------------------------------------
@@ -924,7 +922,7 @@ Friend Class formAdvanced
             If KeyAscii <> System.Windows.Forms.Keys.Enter Then
                 If InStr(1, glbSubsetOfLetters, keyChar, CompareMethod.Text) > 0 Or KeyAscii = System.Windows.Forms.Keys.Back Then
                     cmdLeft.Enabled = True
-                    If glbState = 0 Then
+                    If glbState = constDemo Then
                         cmdRight.Enabled = True
                     End If
                 Else

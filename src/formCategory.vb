@@ -133,13 +133,13 @@ Friend Class formCategory
         cmdGo.Visible = Not boolVisCategories(glbLevel)
         cmdGo.Left = lblHowMany.Left + 15
 
-        If glbState = 2 Then
+        If glbState = constQuiz Then
             glbNumWords = CInt(rbNumberOfQuestions(0).Text)
         Else
             glbNumWords = 0
         End If
 
-        If glbLevel = 3 Or glbLevel = 4 Then
+        If glbLevel = constIntermediate Or glbLevel = constAdvanced Then
             Call FillCommandButtons()
 
             lblHowMany.Visible = True
@@ -151,7 +151,7 @@ Friend Class formCategory
             Next i
             txtHowMany.Left = PanelLeft.Left + 35
             ' State 1 hides the count controls and moves the category column to the middle.
-            If glbState = 1 Then
+            If glbState = constPractice Then
                 For i = 0 To 3
                     rbNumberOfQuestions(i).Visible = False
                 Next i
@@ -187,7 +187,7 @@ Friend Class formCategory
         i = CShort(CType(eventSender, Button).Tag)
         glbselectedCategory = currentCategories(i)
         ' In a quiz the chosen number of words is taken as Go takes it.
-        If glbState = 2 Then
+        If glbState = constQuiz Then
             Call cmdGo_Click(cmdGo, eventArgs)
             Exit Sub
         End If
@@ -246,15 +246,15 @@ Friend Class formCategory
     End Sub
 
     Private Sub txtHowMany_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles txtHowMany.KeyPress
-        ' Backspace is code 8 and digits are 48 to 57. Any other key is turned into 0 and marked
-        ' handled, so it never reaches the box.
+        ' Only backspace and the digits 0 to 9 get through. Any other key is turned into 0 and
+        ' marked handled, so it never reaches the box.
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
         ' Once the box holds 7 characters, only backspace gets through, even over a selection. 7
         ' digits tops out at 9999999, which fits in an Integer for CInt.
-        If Len(txtHowMany.Text) > 6 And KeyAscii <> 8 Then
+        If Len(txtHowMany.Text) > 6 And KeyAscii <> Keys.Back Then
             Call formAdvanced.FlashNBeep(txtHowMany)
             KeyAscii = 0
-        ElseIf (KeyAscii >= 48 And KeyAscii <= 57) Or KeyAscii = 8 Then
+        ElseIf (KeyAscii >= Keys.D0 And KeyAscii <= Keys.D9) Or KeyAscii = Keys.Back Then
 
         Else
             KeyAscii = 0

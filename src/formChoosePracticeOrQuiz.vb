@@ -24,7 +24,7 @@ Friend Class formChoosePracticeOrQuiz
 		
 		strHelpTopic = glbLevelLabels(glbLevel)
 		' Level 2 uses a fixed help page name instead of its level label.
-		If glbLevel = 2 Then
+		If glbLevel = constMyFirstFingerspeller Then
 			strHelpTopic = "MyFirstFingerspeller"
 		End If
 		' For example, label "Alphabet" gives "AlphabetMain.htm".
@@ -44,9 +44,9 @@ Friend Class formChoosePracticeOrQuiz
 		strDescriptions(1, 1) = "Fill-in-the-blank questions with unlimited repeats..."
 		strDescriptions(1, 2) = "Same as practice with only 1 repeat"
 		
-		intNewState(1, 0) = 0
-		intNewState(1, 1) = 1
-		intNewState(1, 2) = 2
+		intNewState(1, 0) = constDemo
+		intNewState(1, 1) = constPractice
+		intNewState(1, 2) = constQuiz
 		
 		refNextForm(1, 0) = formQuickRefChart
 		refNextForm(1, 1) = formAdvanced
@@ -64,9 +64,9 @@ Friend Class formChoosePracticeOrQuiz
 		strDescriptions(2, 1) = "Multiple choice with unlimited repeats..."
 		strDescriptions(2, 2) = "Multiple choice with only 1 repeat"
 		
-		intNewState(2, 0) = 0
-		intNewState(2, 1) = 1
-		intNewState(2, 2) = 2
+		intNewState(2, 0) = constDemo
+		intNewState(2, 1) = constPractice
+		intNewState(2, 2) = constQuiz
 		
 		refNextForm(2, 0) = formQuickRefChart
 		refNextForm(2, 1) = formAdvanced
@@ -84,9 +84,9 @@ Friend Class formChoosePracticeOrQuiz
 		strDescriptions(3, 1) = "Multiple choice with unlimited repeats..."
 		strDescriptions(3, 2) = "Multiple choice with 1 repeat"
 		
-		intNewState(3, 0) = 0
-		intNewState(3, 1) = 1
-		intNewState(3, 2) = 2
+		intNewState(3, 0) = constDemo
+		intNewState(3, 1) = constPractice
+		intNewState(3, 2) = constQuiz
 		
 		refNextForm(3, 0) = formAdvanced
 		refNextForm(3, 1) = formCategory
@@ -105,9 +105,9 @@ Friend Class formChoosePracticeOrQuiz
 		strDescriptions(4, 1) = "Fill-in-the-blank with unlimited repeats..."
 		strDescriptions(4, 2) = "Fill-in-the-blank with 1 repeat"
 		
-		intNewState(4, 0) = 0
-		intNewState(4, 1) = 1
-		intNewState(4, 2) = 2
+		intNewState(4, 0) = constDemo
+		intNewState(4, 1) = constPractice
+		intNewState(4, 2) = constQuiz
 		
 		refNextForm(4, 0) = formQuickRefChart
 		refNextForm(4, 1) = formCategory

@@ -82,25 +82,25 @@ Friend Class formHome
 	' Event handler for Alphabet mode button
 	Private Sub cmdAlphabet_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdAlphabet.Click
 		' glbLevel 1 to 4 selects entries in glbLevelLabels and the first index of glbHelpTopics.
-		glbLevel = 1
+		glbLevel = constAlphabet
 		ChangeForms(Me, formChoosePracticeOrQuiz)
 	End Sub
 	
 	' Event handler for My First Fingerspeller mode button
 	Private Sub cmdMyFirstFingerspeller_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdMyFirstFingerspeller.Click
-		glbLevel = 2
+		glbLevel = constMyFirstFingerspeller
 		ChangeForms(Me, formChoosePracticeOrQuiz)
 	End Sub
 	
 	' Event handler for Intermediate mode button
 	Private Sub cmdIntermediate_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdIntermediate.Click
-		glbLevel = 3
+		glbLevel = constIntermediate
 		ChangeForms(Me, formChoosePracticeOrQuiz)
 	End Sub
 	
 	' Event handler for Advanced mode button
 	Private Sub cmdAdvanced_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdAdvanced.Click
-		glbLevel = 4
+		glbLevel = constAdvanced
 		ChangeForms(Me, formChoosePracticeOrQuiz)
 	End Sub
 	
@@ -111,9 +111,9 @@ Friend Class formHome
 		glbVideoLoaded = False
 		
 		'In the beginning...
-		glbLevel = 2 'default level is "My First Fingerspeller"
+		glbLevel = constMyFirstFingerspeller
 		' State 0 is Demo, 1 is Practice and 2 is Quiz. It is the second index of glbHelpTopics.
-		glbState = 1
+		glbState = constPractice
 		glbLevelLabels(1) = "Alphabet"
 		glbLevelLabels(2) = "My First Fingerspeller"
 		glbLevelLabels(3) = "Intermediate"
