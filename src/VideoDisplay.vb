@@ -267,32 +267,32 @@ LoadAVideoErrorHandler:
     'Data: all parameters are strings
     'Action: include all parameters and the relevant text to display an error to the user
     Public Sub ShowError(ByRef myCode As String, ByRef offendingCommand As String, ByVal lRet As Integer)
-        Dim myGlobalString As String
+        Dim mciMessage As String
         Dim errormessage As String
         Dim i As Short
 
-        'sets the global variable to blank (just in case)
-        myGlobalString = "No Message from mci"
+        'sets the message to a default (just in case)
+        mciMessage = "No Message from mci"
 
         ' The API writes into a preallocated buffer, so the string is padded to at least the 512
         ' characters passed as its length.
         For i = 1 To 512
-            myGlobalString = myGlobalString & " "
+            mciMessage = mciMessage & " "
         Next i
 
-        'fills the global variable (via the errorstring) with the error message that the
+        'fills mciMessage with the error message that the
         'function returns
         errormessage = ""
-        lRet = mciGetErrorString(lRet, myGlobalString, 512)
+        lRet = mciGetErrorString(lRet, mciMessage, 512)
 
         'takes away the extra characters (512) that were requested in the initialisation by vb.
         'moving from the left for one less than the length of the string taking the empty char off the end
-        myGlobalString = Trim(myGlobalString)
-        myGlobalString = Mid(myGlobalString, 1, Len(myGlobalString) - 1)
+        mciMessage = Trim(mciMessage)
+        mciMessage = Mid(mciMessage, 1, Len(mciMessage) - 1)
 
         ' myCode names the failing step: 0 close, 1 open or position, 2 time format, 4 speed, 5
         ' seek.
-        errormessage = myGlobalString & vbCrLf & "Caused by: " & myCode & offendingCommand
+        errormessage = mciMessage & vbCrLf & "Caused by: " & myCode & offendingCommand
 
         MsgBox(errormessage, vbOKOnly, "contact Technical support")
 

@@ -10,7 +10,7 @@ Friend Class formAdvanced
     Dim wordLength As Short                 ' Length of theWord current word user is trying to spell
 
     ' -------------------------------------------------
-    ' These variables control the behavior of formPractice for different levels and states
+    ' These variables control the behavior of this form for different levels and states
     ' For example, if the user is in Level 1, State 0, the text box is not visible so
     ' visTxtEnter(1,0) = false.
     ' ------------------------------------------------
@@ -63,7 +63,7 @@ Friend Class formAdvanced
         refFormBeforeQuickReference = Me
 
         ' ---------------
-        ' Initialization code for formPractice
+        ' Initialization code for this form
         ' ---------------
         If glbNoSetup = False Then
             ' SetupForm and SetupNewQuiz run once per visit while glbNoSetup is False, so a visit
@@ -774,7 +774,6 @@ Friend Class formAdvanced
         Dim oopsCount2 As Short = 0     ' some form of this problem will keep occuring
         Dim word As String
         Dim lengthOfWord As Short
-        ' --- First three variables are who's name I hate most for what they do
         Dim lengthToleranceFactor As Short = 1
         ' -----------------
         ' Find out last letter of theWord
@@ -786,9 +785,9 @@ Friend Class formAdvanced
         Dim lastLetterWord As Short
         Dim firstLetterWord As Short
 
-        Dim lengthIfNotWithinTolerance As Boolean
-        Dim lastLetterIfNotWithinTolerance As Boolean
-        Dim firstLetterIfNotWithinTolerance As Boolean
+        Dim lengthWithinTolerance As Boolean
+        Dim lastLetterMatches As Boolean
+        Dim firstLetterMatches As Boolean
 
         Dim key As String           ' Potential words for the multiple choice options: this is for a little hacking around with a sub-string
 
@@ -815,11 +814,11 @@ Friend Class formAdvanced
             ' If not a duplicate, then call to find out if it is within 1 of the length of the key
 
             If Not wordDictionary.Exists(word) And (word <> key) Then
-                lengthIfNotWithinTolerance = WithinTolerance(lengthOfWord, lengthToleranceFactor)
-                lastLetterIfNotWithinTolerance = CompareLastLetter(lastLetterKey, lastLetterWord)
-                firstLetterIfNotWithinTolerance = CompareFirstLetter(firstLetterKey, firstLetterWord)
+                lengthWithinTolerance = WithinTolerance(lengthOfWord, lengthToleranceFactor)
+                lastLetterMatches = CompareLastLetter(lastLetterKey, lastLetterWord)
+                firstLetterMatches = CompareFirstLetter(firstLetterKey, firstLetterWord)
 
-                If lengthIfNotWithinTolerance And (lastLetterIfNotWithinTolerance Or firstLetterIfNotWithinTolerance) Then
+                If lengthWithinTolerance And (lastLetterMatches Or firstLetterMatches) Then
                     ' Assign the word to the radio button so that the user
                     ' can see it on the screen.  The CheckedChanged event procedure
                     ' uses the text of the button they click on to determine which word
@@ -1021,7 +1020,7 @@ Friend Class formAdvanced
     ' ===========================================================================
     ' Form Events
     ' ===========================================================================
-    Private Sub formPractice_FormClosed(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub formAdvanced_FormClosed(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         ShutDown()
     End Sub
     Private Sub sldSpeedControl_ValueChanged(ByVal Sender As Object, ByVal e As System.EventArgs) Handles sldSpeedControl.ValueChanged

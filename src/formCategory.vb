@@ -5,7 +5,7 @@ Friend Class formCategory
 	Dim moreCategories As Short
     Dim isInitializing As Boolean = True
     Dim isSetUp As Boolean = False
-    Dim strNumWords(4, 3) As Short
+    Dim shtNumWords(4, 3) As Short
     Dim boolVisCategories(4) As Boolean
     Dim currentCategories(3) As Short
     Dim refNextForm(4) As Form
@@ -42,24 +42,24 @@ Friend Class formCategory
         intPosDetails(InMiddle) = 425
         intPosDetails(OnRight) = 600
 
-        strNumWords(1, 0) = " 10"
-        strNumWords(1, 1) = " 25"
-        strNumWords(1, 2) = " 50"
+        shtNumWords(1, 0) = 10
+        shtNumWords(1, 1) = 25
+        shtNumWords(1, 2) = 50
         boolVisCategories(1) = False
 
-        strNumWords(2, 0) = " 10"
-        strNumWords(2, 1) = " 25"
-        strNumWords(2, 2) = " 50"
+        shtNumWords(2, 0) = 10
+        shtNumWords(2, 1) = 25
+        shtNumWords(2, 2) = 50
         boolVisCategories(2) = False
 
-        strNumWords(3, 0) = " 10"
-        strNumWords(3, 1) = " 25"
-        strNumWords(3, 2) = " 50"
+        shtNumWords(3, 0) = 10
+        shtNumWords(3, 1) = 25
+        shtNumWords(3, 2) = 50
         boolVisCategories(3) = True
 
-        strNumWords(4, 0) = " 10"
-        strNumWords(4, 1) = " 25"
-        strNumWords(4, 2) = " 50"
+        shtNumWords(4, 0) = 10
+        shtNumWords(4, 1) = 25
+        shtNumWords(4, 2) = 50
         boolVisCategories(4) = True
 
         moreCategories = 0
@@ -117,9 +117,8 @@ Friend Class formCategory
         PanelLeft.Left = lblHowMany.Left + 107
         For i = 0 To 3
             rbNumberOfQuestions(i).Checked = False
-            ' strNumWords is Short, so " 10" was stored as 10 and the text becomes "10". The fourth
-            ' button has no number of its own: it stands for the box beside it.
-            If i < 3 Then rbNumberOfQuestions(i).Text = CStr(strNumWords(glbLevel, i))
+            ' The fourth button has no number of its own: it stands for the box beside it.
+            If i < 3 Then rbNumberOfQuestions(i).Text = CStr(shtNumWords(glbLevel, i))
             rbNumberOfQuestions(i).Enabled = True
             rbNumberOfQuestions(i).Visible = True
         Next i

@@ -44,9 +44,9 @@ Friend Class formHome
 		System.Console.WriteLine("The current culture is now {0}", Application.CurrentCulture.Name)
 		
 		' Initialize global classic speed
+		' The label text minus its first character is the unit shown after each speed.
 		speedMetric = formAdvanced.lblLettersPerSecond.Text.Substring(1)
 		
-		' The label text minus its first character becomes the speed value.
 		InitializeVideoVariables()
 		
 		'set path variable for animation - pulls demo video from software folder as well
