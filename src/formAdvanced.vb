@@ -392,7 +392,7 @@ Friend Class formAdvanced
                 Loop
 
                 If intQuizResultsAnswer = MsgBoxResult.Yes Then
-                    Globals.ChangeForms(Me, formResults)
+                    ChangeForms(Me, formResults)
                 Else
                     ' The new quiz starts with its counts and results button hidden.
                     SetupNewQuiz()

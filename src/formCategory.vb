@@ -20,9 +20,9 @@ Friend Class formCategory
     Dim cmdCategory(3) As Button
 
 	Private Sub cmdHelp_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdHelp.Click
-        Dim strKeywords As String
-        strKeywords = glbHelpTopics(glbLevel, glbState)
-        Call ShowHelp(strKeywords)
+        Dim strHelpTopic As String
+        strHelpTopic = glbHelpTopics(glbLevel, glbState)
+        Call ShowHelp(strHelpTopic)
 	End Sub
 
     Private Sub formCategory_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
