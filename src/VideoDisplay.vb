@@ -280,8 +280,7 @@ LoadAVideoErrorHandler:
             mciMessage = mciMessage & " "
         Next i
 
-        'fills mciMessage with the error message that the
-        'function returns
+        'fills mciMessage with the error message that the function returns
         errormessage = ""
         lRet = mciGetErrorString(lRet, mciMessage, 512)
 
