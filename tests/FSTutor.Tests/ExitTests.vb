@@ -3,18 +3,8 @@
 ''' server with xdotool and wmctrl as a user's mouse and window manager would.
 ''' </summary>
 Public Class ExitTests
-    Private Shared Function Run(ByVal tool As String, ByVal arguments As String) As String
-        Dim info As New ProcessStartInfo(tool, arguments) With {.UseShellExecute = False, .RedirectStandardOutput = True}
-        Using p = Process.Start(info)
-            Dim output = p.StandardOutput.ReadToEnd()
-            p.WaitForExit()
-            Return output
-        End Using
-    End Function
-
     Private Shared Sub ClickButton(ByVal text As String)
-        Dim window = Run("xdotool", "search --sync --onlyvisible --name ""^" & text & "$""").Split(ChrW(10))(0)
-        Run("xdotool", "mousemove --window " & window & " 10 10 click 1")
+        Run("xdotool", "mousemove --window " & OnScreen(text) & " 10 10 click 1")
     End Sub
 
     <Theory>
@@ -46,10 +36,9 @@ Public Class ExitTests
         Using program = Process.Start(info)
             ClickButton("Alphabet")
             ClickButton("Practice")
-            Dim deadline = DateTime.Now.AddSeconds(30)
-            Do Until IO.File.ReadAllText(info.EnvironmentVariables("MCI_LOG")).Contains("seek animation") OrElse DateTime.Now > deadline
-                Threading.Thread.Sleep(100)
-            Loop
+            ' The practice screen is left once it is on the screen, as a user sees it: the window
+            ' manager takes a close only for a window that it has put there.
+            OnScreen("Fingerspelling Tutor by Brightwave Studio")
             If how = "button" Then
                 ClickButton("Exit Program")
             Else

@@ -91,9 +91,12 @@ Public Class QuizTests
         Dim other As Form = Nothing
         OnUi(Sub()
                  AddHandler Forms.formCategory.Activated, count
-                 other = New Form()
+                 other = New Form() With {.Text = "Another window"}
                  other.Show()
              End Sub)
+        ' A user brings it forward from the task bar once it is on the screen.
+        OnScreen("Another window")
+        Run("wmctrl", "-a ""Another window""")
         WaitFor(Function() Form.ActiveForm Is other, "another window")
         OnUi(Sub() other.Close())
         WaitFor(Function() activations > 0, "the screen activated again")

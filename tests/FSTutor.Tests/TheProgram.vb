@@ -116,6 +116,24 @@ Friend Module TheProgram
         Click(activity)
     End Sub
 
+    ''' <summary>Runs a tool of the X desktop (xdotool, wmctrl) and gives back what it printed.</summary>
+    Public Function Run(ByVal tool As String, ByVal arguments As String) As String
+        Dim info As New ProcessStartInfo(tool, arguments) With {.UseShellExecute = False, .RedirectStandardOutput = True}
+        Using p = Process.Start(info)
+            Dim output = p.StandardOutput.ReadToEnd()
+            p.WaitForExit()
+            Return output
+        End Using
+    End Function
+
+    ''' <summary>
+    ''' Waits until the window that Mono names by its text (a form or a button) is on the screen,
+    ''' and gives back its X window.
+    ''' </summary>
+    Public Function OnScreen(ByVal text As String) As String
+        Return Run("xdotool", "search --sync --onlyvisible --name ""^" & text & "$""").Split(ChrW(10))(0)
+    End Function
+
     ''' <summary>Answers a message box of the program by its caption and button.</summary>
     Public Sub Answer(ByVal caption As String, ByVal button As String)
         Dim box As Form = Nothing
