@@ -73,6 +73,9 @@ Public Class QuizTests
         Click(Function() Forms.formAdvanced.cmdLeft)
         Later(Sub() Forms.formAdvanced.panelAnswerChoices.Controls.OfType(Of RadioButton).First().PerformClick())
         Answer("Congratulations", "No")
+        ' The quiz screen waits to be the active window again before it sets up the quiz anew; a
+        ' user sees it in front before leaving it.
+        WaitFor(Function() Form.ActiveForm Is Forms.formAdvanced, "the quiz screen active again")
 
         Choose(Function() Forms.formHome.cmdAdvanced, Function() Forms.formChoosePracticeOrQuiz.cmd2)
         WaitActive(Function() Forms.formCategory)
