@@ -131,7 +131,9 @@ Friend Module TheProgram
     ''' and gives back its X window.
     ''' </summary>
     Public Function OnScreen(ByVal text As String) As String
-        Return Run("xdotool", "search --sync --onlyvisible --name ""^" & text & "$""").Split(ChrW(10))(0)
+        Dim window = Run("timeout", "30 xdotool search --sync --onlyvisible --name ""^" & text & "$""").Split(ChrW(10))(0)
+        If window = "" Then Throw New TimeoutException("waited for " & text & " on the screen")
+        Return window
     End Function
 
     ''' <summary>Answers a message box of the program by its caption and button.</summary>
