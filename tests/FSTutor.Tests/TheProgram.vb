@@ -131,9 +131,15 @@ Friend Module TheProgram
     ''' and gives back its X window.
     ''' </summary>
     Public Function OnScreen(ByVal text As String) As String
-        Dim window = Run("timeout", "30 xdotool search --sync --onlyvisible --name ""^" & text & "$""").Split(ChrW(10))(0)
-        If window = "" Then Throw New TimeoutException("waited for " & text & " on the screen")
-        Return window
+        Dim deadline = DateTime.Now.AddSeconds(30)
+        Do
+            ' xdotool ends a search with no answer, --sync or not, when a window goes away while
+            ' the search reads it (X error BadWindow): the search is made again until the deadline.
+            Dim window = Run("xdotool", "search --onlyvisible --name ""^" & text & "$""").Split(ChrW(10))(0)
+            If window <> "" Then Return window
+            If DateTime.Now > deadline Then Throw New TimeoutException("waited for " & text & " on the screen")
+            Thread.Sleep(50)
+        Loop
     End Function
 
     ''' <summary>Answers a message box of the program by its caption and button.</summary>
