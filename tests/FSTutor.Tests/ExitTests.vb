@@ -36,12 +36,12 @@ Public Class ExitTests
         Using program = Process.Start(info)
             ClickButton("Alphabet")
             ClickButton("Practice")
-            ' The practice screen is left once it is on the screen, as a user sees it: the window
-            ' manager takes a close only for a window that it has put there.
-            OnScreen("Fingerspelling Tutor by Brightwave Studio")
             If how = "button" Then
                 ClickButton("Exit Program")
             Else
+                ' The practice screen is closed once it is on the screen, as a user sees it: the
+                ' window manager takes a close only for a window that it has put there.
+                OnScreen("Fingerspelling Tutor by Brightwave Studio")
                 Run("wmctrl", "-c ""Fingerspelling Tutor by Brightwave Studio""")
             End If
             Dim ended = program.WaitForExit(20000)
